@@ -1,0 +1,91 @@
+Imports System.Data.OleDb
+Imports UtilidadesNet
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Public Class frmPrincipal
+    Inherits System.Windows.Forms.Form
+
+    Dim ConnectionHelper As ConexionNet
+    Dim UtilityHelper As Utilidades1Net
+    Friend WithEvents objPanel_formapago As PanelTactil2017.ObjetoPanel
+    Dim StatusText As String
+    Dim TitleText As String
+    Dim HeaderText As String
+    Dim FooterText As String
+    Dim ValueText As String
+
+    Dim SearchTextBox As TextBox
+
+    ''' <summary>
+    ''' Holds the connection passed to New. The form does not create it, and every helper built in
+    ''' New uses this same object.
+    ''' </summary>
+    Dim MainConnection As OleDbConnection
+    Dim BackupConnection As OleDbConnection
+
+    Dim _resizer As RedimensionarNet
+    Dim _colorizer As ColorearNet
+    Dim DiscoName As String
+    Dim ProcedureName As String
+    Dim WidthRatio As Double
+    Dim HeightRatio As Double
+
+    Dim TranslationLanguage As String
+    Dim ConnectionKey As String
+    Dim DatabaseName As String
+    Dim _translator As IdiomasNet
+
+    ''' <summary>
+    ''' Shadows hides the inherited Control.DefaultBackColor and DefaultForeColor, so inside this
+    ''' class these names refer to these private fields, not the framework defaults.
+    ''' </summary>
+    Private Shadows DefaultBackColor As Color
+    Private Shadows DefaultForeColor As Color
+
+    Public color_padre As Color
+    Public color_resalto As Color
+    Public color_boton As Color
+    Public color_marcoboton As Color
+    Public color_hijo As System.Drawing.Color
+    Public color_letra As System.Drawing.Color
+    Public color_cajatexto As System.Drawing.Color
+    Public color_foco As System.Drawing.Color
+    Public color_barra As System.Drawing.Color
+
+    'Requerido por el Diseñador de Windows Forms
+
+    ''' <summary>
+    ''' Stores the caller's connection and settings, builds the helpers that depend on them, then
+    ''' opens the report connection and starts the window.
+    ''' </summary>
+    Public Sub New(ByVal conexion As OleDbConnection, ByVal disco As String, ByVal proc As String, ByVal idiomaTrad As String)
+
+        SelectionIndex = 0
+        DraftText = ""
+        ValidationHelper = New ComprobacionesNet
+        MainConnection = conexion
+        ConnectionHelper = New ConexionNet(MainConnection)
+        DiscoName = disco
+        ProcedureName = proc
+        ' The colour key joins the assembly name, a resource string and the namespace-qualified
+        ' type name. Two forms with the same class name in different namespaces therefore get
+        ' separate keys.
+        _colorizer = New ColorearNet(MainConnection, DiscoName, ProcedureName, Reflection.Assembly.GetExecutingAssembly().GetName().Name & Global.Resources.StringTable.ReadString(3878) & Me.GetType().ToString())
+
+        ' The resizer is built on the same connection, disk name and procedure name as the
+        ' colourer.
+        _resizer = New RedimensionarNet(MainConnection, DiscoName, ProcedureName)
+
+        TranslationLanguage = idiomaTrad
+        ' This is plain concatenation with no separator, so disco "D1" and proc "P2" give "D1P2".
+        ConnectionKey = DiscoName & ProcedureName
+
+        ' These two calls come after MainConnection, DiscoName and ProcedureName are assigned, so
+        ' they see the values passed to New.
+        AbroConexionInformes()
+        DatabaseName = obtenerNombreBD()
+
+        ' This is called last, once every field above is set, so lanzarPrincipal runs with the
+        ' connection, helpers, language and DatabaseName already in place.
+        lanzarPrincipal()
+    End Sub
+End Class
