@@ -17,7 +17,6 @@ Partial Public Class frmPrincipal
     ' Controles
 
 #Region "Instanciamiento Formulario"
-    Private Shared Instance As frmPrincipal
 
 #End Region
 
@@ -205,7 +204,7 @@ Partial Public Class frmPrincipal
 #Region "Boton salir"
     Private Sub OnSalirClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles bt_salir.Click
         ' The shared instance is cleared before the form closes.
-        Instance = Nothing
+        _instance = Nothing
         Me.Close()
     End Sub
 #End Region
@@ -336,7 +335,7 @@ Partial Public Class frmPrincipal
                 Mensaje = MsgBox("¿Desea borrar el posicionamiento " & TitleText & "?", MsgBoxStyle.OkCancel)
                 If Mensaje = MsgBoxResult.Ok Then
                     ' The row is deleted only after OK. Cancel just reloads the screen.
-                    Dim EliminarFormaPago As Integer = ConnectionHelper.Update_BD_Local("FORMAPAGO", condicion, "", False, "ID = " & Val(StatusText) & "")
+                    Dim EliminarFormaPago As Integer = ConnectionHelper.Delete_BD_Local("FORMAPAGO", "ID = " & Val(StatusText) & "")
                 End If
                 PantallaInicial()
             Else

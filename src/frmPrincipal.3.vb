@@ -274,7 +274,7 @@ Partial Public Class frmPrincipal
         Dim tipolic As String = UtilityHelper.ObtenerTipoLic()
         Dim resultado As Boolean = True
         ' Licence type 3 skips the date check and is always valid.
-        If Not tipolic = 3 Then resultado = UtilityHelper.ComprobarFechas(tipolic)
+        If Not tipolic = "3" Then resultado = UtilityHelper.ComprobarFechas(tipolic)
         Return resultado
     End Function
 

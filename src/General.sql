@@ -1,0 +1,3 @@
+-- General database (General.mdb beside the program): the data of this PC.
+CREATE TABLE DATOS_PC (DISCO TEXT, PROCESADOR TEXT);
+INSERT INTO DATOS_PC (DISCO, PROCESADOR) VALUES ('5E3A-91C4', 'BFEBFBFF000906EA');
