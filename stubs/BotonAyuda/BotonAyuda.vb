@@ -1,4 +1,5 @@
-' Stand-in for the maker's help button BotonAyuda: a press opens the address in WebAyuda.
+' Stand-in for the maker's help button BotonAyuda: a press opens the address in WebAyuda with the
+' desktop's opener, xdg-open (Mono does not open addresses by shell execute here).
 Namespace Global.BotonAyuda
 
     Public Class BotonAyuda
@@ -12,7 +13,7 @@ Namespace Global.BotonAyuda
 
         Protected Overrides Sub OnClick(ByVal e As EventArgs)
             MyBase.OnClick(e)
-            Process.Start(WebAyuda)
+            Process.Start("xdg-open", """" & WebAyuda & """")
         End Sub
 
     End Class
