@@ -9,6 +9,14 @@ Public Class FormasDePagoTests
         Assert.False(ventana.txt_nombre.Enabled OrElse ventana.txt_posicionpantalla.Enabled OrElse ventana.bt_color_formapago.Enabled OrElse ventana.chek_tarjeta.Enabled OrElse ventana.chkPred.Enabled)
     End Sub
 
+    ''' <summary>The window with the second method, TARJETA, selected and Modify pressed.</summary>
+    Private Shared Function ModificandoTarjeta() As frmPrincipal
+        Dim ventana = Iniciar()
+        Pulsar(Objetos(ventana)(1))
+        Pulsar(ventana.cmdmodificar)
+        Return ventana
+    End Function
+
     <Fact>
     Public Sub Lista_UnBotonPorFilaEnOrdenDeIdConSuColorYLaPrimeraMostrada()
         Dim ventana = Iniciar()
@@ -71,9 +79,7 @@ Public Class FormasDePagoTests
 
     <Fact>
     Public Sub Cancelar_VuelveALaConsultaConLaPrimeraForma()
-        Dim ventana = Iniciar()
-        Pulsar(Objetos(ventana)(1))
-        Pulsar(ventana.cmdmodificar)
+        Dim ventana = ModificandoTarjeta()
 
         Pulsar(ventana.bt_cancelar)
 
@@ -83,9 +89,7 @@ Public Class FormasDePagoTests
 
     <Fact>
     Public Sub Aceptar_NoGrabaYRecargaLaFormaSeleccionada()
-        Dim ventana = Iniciar()
-        Pulsar(Objetos(ventana)(1))
-        Pulsar(ventana.cmdmodificar)
+        Dim ventana = ModificandoTarjeta()
         ventana.txt_nombre.Text = "OTRA"
 
         Pulsar(ventana.bt_aceptar)
