@@ -38,8 +38,8 @@ Partial Public Class frmPrincipal
         AbroConexionInformes()
         DatabaseName = obtenerNombreBD()
         TranslationLanguage = "NO"
-        ' Obtengo el Path
-        Dim consulta As DataTableReader = ConnectionHelper.ConsultaBD_DataTableReader("Select [VALOR] from GENERAL where NOMBRE ='RUTABASE'")
+        ' Obtengo el idioma
+        Dim consulta As DataTableReader = ConnectionHelper.ConsultaBD_DataTableReader("Select [VALOR] from GENERAL where NOMBRE ='IDIOMA'")
         If consulta.Read Then
             TranslationLanguage = IIf(IsDBNull(consulta.Item("VALOR")), "NO", consulta.Item("VALOR"))
         End If
@@ -152,6 +152,8 @@ Partial Public Class frmPrincipal
         datos_formapago = ConnectionHelper.ConsultaBD_DataTableReader(forma)
         While datos_formapago.Read
 
+            ' The Tag carries the row's colour, which Save writes back unless another is picked.
+            bt_color_formapago.Tag = datos_formapago("COLORF").ToString
             If datos_formapago("COLORF").ToString.Length > 0 Then
                 bt_color_formapago.BackColor = Color.FromArgb(255, Color.FromArgb(CInt(datos_formapago("COLORF"))))
                 FooterText = bt_color_formapago.Tag
@@ -165,13 +167,18 @@ Partial Public Class frmPrincipal
             If Not IsDBNull(datos_formapago("RUTAIMAGEN")) Then
                 If datos_formapago("RUTAIMAGEN").ToString.Length > 0 Then
                     If File.Exists(Application.StartupPath() & "\img\FormaPago\" & datos_formapago("RUTAIMAGEN")) Then
+                        ' The image shown before is released, so its file is no longer locked.
+                        Dim anterior As Image = pic_foto.Image
                         pic_foto.Image = Image.FromFile(Application.StartupPath() & "\img\FormaPago\" & datos_formapago("RUTAIMAGEN"))
+                        If anterior IsNot Nothing Then anterior.Dispose()
                     End If
                 End If
                 HeaderText = datos_formapago("RUTAIMAGEN")
             Else
                 If File.Exists(Application.StartupPath() & "\img\FormaPago\_SinImagen.jpg") Then
+                    Dim anterior As Image = pic_foto.Image
                     pic_foto.Image = Image.FromFile(Application.StartupPath() & "\img\FormaPago\_SinImagen.jpg")
+                    If anterior IsNot Nothing Then anterior.Dispose()
                 End If
             End If
             ' Only -1 ticks the card box (the Yes/No True of OLE DB databases). Any other value,
@@ -224,6 +231,7 @@ Partial Public Class frmPrincipal
         End If
         On Error GoTo 0
         bt_color_formapago.BackColor = color_cajatexto
+        bt_color_formapago.Tag = Nothing
     End Sub
 #End Region
 

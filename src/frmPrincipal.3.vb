@@ -123,7 +123,7 @@ Partial Public Class frmPrincipal
             'CAMPO DESCRIPCION
             sql_str = StringTable.ReadString(1207) + txt_nombre.Text.Replace("'", "''") + StringTable.ReadString(1204)
             'CAMPO POSICIONPANTALLA
-            sql_str = sql_str + StringTable.ReadString(1222) + txt_posicionpantalla.Text.Replace("'", "''") + StringTable.ReadString(1204)
+            sql_str = sql_str & StringTable.ReadString(1222) & IIf(txt_posicionpantalla.Text = "", 0, txt_posicionpantalla.Text.Replace("'", "''")) & StringTable.ReadString(1204)
             'CAMPO FOTO
             sql_str = sql_str + StringTable.ReadString(1241) + nombre_foto.Replace("'", "''") + StringTable.ReadString(1204)
             'CAMPO COLORFONDO

@@ -84,13 +84,15 @@ Partial Public Class frmPrincipal
                     'todo ok
                     Dim strconexion As String = RecursosTextos.Proveedor & fichero
 
-                    MainConnection = New OleDbConnection(strconexion)
+                    Dim conexion As New OleDbConnection(strconexion)
 
                     Try
-                        ' If Open fails, MainConnection stays assigned but closed, and no message
-                        ' is shown.
-                        MainConnection.Open()
+                        conexion.Open()
+                        MainConnection = conexion
                     Catch ex As Exception
+                        ' If Open fails, the message is shown and MainConnection keeps the
+                        ' database it had.
+                        Dim boton_pulsado As DialogResult = MessageBox.Show(RecursosMensajes.Mensaje + ex.Message)
                     End Try
 
                 End If

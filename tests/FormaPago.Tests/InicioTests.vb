@@ -20,6 +20,19 @@ Public Class InicioTests
     End Sub
 
     <Fact>
+    Public Sub InicioAutonomo_ElIdiomaEsElDeGeneralAunqueHayaRutaBase()
+        Dim general As New Mono.Data.Sqlite.SqliteCommand("UPDATE GENERAL SET VALOR = ? WHERE NOMBRE = ?", ConexionNet.AbrirConexion()._conexion.Sqlite)
+        general.Parameters.Add(New Mono.Data.Sqlite.SqliteParameter() With {.Value = "C:\FormaPago"})
+        general.Parameters.Add(New Mono.Data.Sqlite.SqliteParameter() With {.Value = "RUTABASE"})
+        general.ExecuteNonQuery()
+
+        Dim ventana = Iniciar()
+
+        ' The language handed to the notices and the translation is IDIOMA's, not the path.
+        Assert.Equal("Español", GetType(frmPrincipal).GetField("TranslationLanguage", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(ventana))
+    End Sub
+
+    <Fact>
     Public Sub Inicio_PintaConElEsquemaDelPcYEscalaALaPantalla()
         Dim ventana = Iniciar()
 
