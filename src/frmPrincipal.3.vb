@@ -43,7 +43,9 @@ Partial Public Class frmPrincipal
                     On Error GoTo 0
                 Else
                     If File.Exists(Application.StartupPath + StringTable.ReadString(762)) Then
+                        Dim anterior As Image = pic_foto.Image
                         pic_foto.Image = Image.FromFile(Application.StartupPath + StringTable.ReadString(762))
+                        If anterior IsNot Nothing Then anterior.Dispose()
                     End If
                     rutaorg_foto = pic_foto.Tag
                     nombre_foto = Path.GetFileName(rutaorg_foto)
@@ -96,7 +98,8 @@ Partial Public Class frmPrincipal
                 bt_salir.Visible = True
             End If
         End If
-        If DraftText = StringTable.ReadString(885) Then
+        ' As in the insert above, nothing is written while the name box is empty.
+        If DraftText = StringTable.ReadString(885) AndAlso Not ValidateName() Then
             If Not pic_foto.Tag = "" Then
                 'Graba la foto en el directorio destino
                 On Error Resume Next
@@ -106,7 +109,9 @@ Partial Public Class frmPrincipal
                 On Error GoTo 0
             Else
                 If File.Exists(Application.StartupPath + StringTable.ReadString(762)) Then
+                    Dim anterior As Image = pic_foto.Image
                     pic_foto.Image = Image.FromFile(Application.StartupPath + StringTable.ReadString(762))
+                    If anterior IsNot Nothing Then anterior.Dispose()
                 End If
                 rutaorg_foto = pic_foto.Tag
                 nombre_foto = Path.GetFileName(rutaorg_foto)

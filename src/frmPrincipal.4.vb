@@ -133,19 +133,22 @@ Partial Public Class frmPrincipal
         con_disco = New OleDbConnection(conexion_disco)
         con_disco.Open()
 
-        'Creamos la conexion a la base de datos
-        Dim conc As ConexionNet = New ConexionNet(con_disco)
+        Try
+            'Creamos la conexion a la base de datos
+            Dim conc As ConexionNet = New ConexionNet(con_disco)
 
-        rs = conc.ConsultaBD_DataTableReader(RecursosTextos.DATOS_PC)
+            rs = conc.ConsultaBD_DataTableReader(RecursosTextos.DATOS_PC)
 
-        ' Only the first row is read.
-        If rs.Read Then
-            disco = rs(RecursosTextos.DISCO)
-            procesador = rs(RecursosTextos.PROCESADOR)
+            ' Only the first row is read.
+            If rs.Read Then
+                disco = rs(RecursosTextos.DISCO)
+                procesador = rs(RecursosTextos.PROCESADOR)
 
-        End If
+            End If
 
-        con_disco.Close()
+        Finally
+            con_disco.Close()
+        End Try
 
 
     End Sub
