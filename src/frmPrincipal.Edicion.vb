@@ -23,9 +23,9 @@ Partial Public Class frmPrincipal
         Dim sql_str As String = ""
         Dim nombre_foto As String = ""
         Dim rutaorg_foto As String = ""
-        ' The two branches below are chosen by DraftText matching one of two StringTable entries.
+        ' The two branches below are chosen by EditMode matching one of two StringTable entries.
         ' If it matches neither, nothing is written, but the reload steps at the end still run.
-        If DraftText = StringTable.ReadString(874) Then
+        If EditMode = StringTable.ReadString(874) Then
             ' ValidateName returns True when the name box is empty, so the insert runs only when a
             ' name was typed.
             If Not ValidateName() Then
@@ -55,13 +55,13 @@ Partial Public Class frmPrincipal
                 End If
                 If chek_tarjeta.Checked Then
                     ' The card flag is stored as 1 or 0, never as a Boolean.
-                    SelectionIndex = 1
+                    CardFlag = 1
                 Else
-                    SelectionIndex = 0
+                    CardFlag = 0
                 End If
                 ' The colour is stored as the decimal text of Color.ToArgb. For example, opaque
                 ' red is -65536.
-                FooterText = bt_color_formapago.Tag
+                ColorValue = bt_color_formapago.Tag
                 txt_nombre.Text = IIf(IsDBNull(txt_nombre.Text), StringTable.ReadString(814), txt_nombre.Text)
                 txt_posicionpantalla.Text = IIf(IsDBNull(txt_posicionpantalla.Text), StringTable.ReadString(814), txt_posicionpantalla.Text)
                 ' The code is taken once and reused in the default update below, so both
@@ -76,9 +76,9 @@ Partial Public Class frmPrincipal
                 'CAMPO FOTO 
                 sql_str = sql_str + StringTable.ReadString(1241) + nombre_foto.Replace("'", "''") + StringTable.ReadString(1204)
                 'CAMPO COLORFONDO
-                sql_str = sql_str + StringTable.ReadString(1256) + FooterText + StringTable.ReadString(1204)
+                sql_str = sql_str + StringTable.ReadString(1256) + ColorValue + StringTable.ReadString(1204)
                 ' tarjeta
-                sql_str = sql_str & StringTable.ReadString(1269) & SelectionIndex & StringTable.ReadString(1204)
+                sql_str = sql_str & StringTable.ReadString(1269) & CardFlag & StringTable.ReadString(1204)
                 sql_str += StringTable.ReadString(1286)
                 'INSERCCION EN LA TABLA LOCAL
                 ConnectionHelper.Insert_BD_Local(StringTable.ReadString(1040), sql_str, "", False, "")
@@ -99,7 +99,7 @@ Partial Public Class frmPrincipal
             End If
         End If
         ' As in the insert above, nothing is written while the name box is empty.
-        If DraftText = StringTable.ReadString(885) AndAlso Not ValidateName() Then
+        If EditMode = StringTable.ReadString(885) AndAlso Not ValidateName() Then
             If Not pic_foto.Tag = "" Then
                 'Graba la foto en el directorio destino
                 On Error Resume Next
@@ -118,11 +118,11 @@ Partial Public Class frmPrincipal
                 nombre_foto = StringTable.ReadString(1166)
             End If
             If chek_tarjeta.Checked Then
-                SelectionIndex = 1
+                CardFlag = 1
             Else
-                SelectionIndex = 0
+                CardFlag = 0
             End If
-            FooterText = bt_color_formapago.Tag
+            ColorValue = bt_color_formapago.Tag
             txt_nombre.Text = IIf(IsDBNull(txt_nombre.Text), StringTable.ReadString(814), txt_nombre.Text)
             txt_posicionpantalla.Text = IIf(IsDBNull(txt_posicionpantalla.Text), StringTable.ReadString(814), txt_posicionpantalla.Text)
             'CAMPO DESCRIPCION
@@ -132,17 +132,17 @@ Partial Public Class frmPrincipal
             'CAMPO FOTO
             sql_str = sql_str + StringTable.ReadString(1241) + nombre_foto.Replace("'", "''") + StringTable.ReadString(1204)
             'CAMPO COLORFONDO
-            sql_str = sql_str + StringTable.ReadString(1256) + FooterText + StringTable.ReadString(1204)
+            sql_str = sql_str + StringTable.ReadString(1256) + ColorValue + StringTable.ReadString(1204)
             'CAMPO FORMA DE PAGO TARJETA
-            sql_str = sql_str & StringTable.ReadString(1269) & SelectionIndex & StringTable.ReadString(1204)
-            ' The condition is built from StatusText, so StatusText must already hold the code of
+            sql_str = sql_str & StringTable.ReadString(1269) & CardFlag & StringTable.ReadString(1204)
+            ' The condition is built from SelectedId, so SelectedId must already hold the code of
             ' the record being edited.
-            ConnectionHelper.Update_BD_Local(StringTable.ReadString(1040), sql_str, "", False, StringTable.ReadString(1059) + StatusText + StringTable.ReadString(814), False, "", "", "", -1L)
+            ConnectionHelper.Update_BD_Local(StringTable.ReadString(1040), sql_str, "", False, StringTable.ReadString(1059) + SelectedId + StringTable.ReadString(814), False, "", "", "", -1L)
             If chkPred.Checked Then
                 ConnectionHelper.Update_BD_Local(StringTable.ReadString(1305), StringTable.ReadString(1324), "", False, "", False, "", "", "", -1L)
-                ' This uses StatusText, the code of the edited record, rather than a newly
+                ' This uses SelectedId, the code of the edited record, rather than a newly
                 ' generated code.
-                ConnectionHelper.Update_BD_Local(StringTable.ReadString(1305), StringTable.ReadString(1351), "", False, StringTable.ReadString(1189) + StatusText, False, "", "", "", -1L)
+                ConnectionHelper.Update_BD_Local(StringTable.ReadString(1305), StringTable.ReadString(1351), "", False, StringTable.ReadString(1189) + SelectedId, False, "", "", "", -1L)
             End If
             bt_aceptar.Visible = False
             bt_cancelar.Visible = False
@@ -240,7 +240,7 @@ Partial Public Class frmPrincipal
                 sender.Tag = cadena
                 sender.BackColor = openFD.Color
             End If
-            FooterText = bt_color_formapago.Tag
+            ColorValue = bt_color_formapago.Tag
         End If
     End Sub
 
@@ -268,7 +268,7 @@ Partial Public Class frmPrincipal
         If IsLicenseValid() = False Then
             ' The form closes after the notice, and _instance is cleared first so Instance builds
             ' a new form on the next request.
-            Dim mfrmPri10 As New Avisos.frmModCaducado(MainConnection, DiscoName, ProcedureName, _resizer, TranslationLanguage)
+            Dim mfrmPri10 As New Avisos.frmModCaducado(MainConnection, DiscoName, ProcessorName, _resizer, TranslationLanguage)
             Dim resp As DialogResult = mfrmPri10.ShowDialog()
             _instance = Nothing
             Me.Close()
@@ -285,7 +285,7 @@ Partial Public Class frmPrincipal
 
     Private Sub OnTextBoxEnter(sender As Object, e As EventArgs) Handles txt_nombre.GotFocus, txt_posicionpantalla.GotFocus
         ' The last focused box is remembered so the on-screen keys write into it.
-        SearchTextBox = DirectCast(sender, TextBox)
+        ActiveTextBox = DirectCast(sender, TextBox)
         sender.BackColor = _colorizer.ObtenerColor_Foco
         sender.Focus()
     End Sub
@@ -314,12 +314,12 @@ Partial Public Class frmPrincipal
 
     Public Sub EscribirTeclado(tecla As Object)
         Dim codigo_tecla As Integer
-        If SearchTextBox IsNot Nothing Then
+        If ActiveTextBox IsNot Nothing Then
             ' When the whole text is selected, the next key replaces it instead of appending.
-            If SearchTextBox.SelectionLength = SearchTextBox.Text.Length Then
-                SearchTextBox.Text = ""
+            If ActiveTextBox.SelectionLength = ActiveTextBox.Text.Length Then
+                ActiveTextBox.Text = ""
             End If
-            SearchTextBox.SelectionStart = SearchTextBox.Text.Length
+            ActiveTextBox.SelectionStart = ActiveTextBox.Text.Length
             Dim boton As Button = DirectCast(tecla, Button)
             ' Tags longer than one character are special keys. The tag at 2270 maps to backspace
             ' and the one at 2283 to space.
@@ -333,7 +333,7 @@ Partial Public Class frmPrincipal
                 End If
             Else
                 Dim letra As Char = boton.Tag
-                Select Case SearchTextBox.Name
+                Select Case ActiveTextBox.Name
                     ' Only the box whose name matches string 2298 sends the key through
                     ' textoSoloNumeros first.
                     Case StringTable.ReadString(2298)
@@ -343,14 +343,14 @@ Partial Public Class frmPrincipal
                 codigo_tecla = Asc(letra)
             End If
             On Error Resume Next
-            If Not SearchTextBox.ReadOnly Then
+            If Not ActiveTextBox.ReadOnly Then
                 ' Backspace on an empty box falls through and changes nothing.
-                If codigo_tecla = Keys.Back And Len(SearchTextBox.Text) > 0 Then
-                    SearchTextBox.Text = SearchTextBox.Text.Substring(0, Len(SearchTextBox.Text) - 1)
+                If codigo_tecla = Keys.Back And Len(ActiveTextBox.Text) > 0 Then
+                    ActiveTextBox.Text = ActiveTextBox.Text.Substring(0, Len(ActiveTextBox.Text) - 1)
                 Else
                     ' Key code 13 (Enter) is never appended as text.
                     If codigo_tecla <> Keys.Back And codigo_tecla <> Keys.Enter Then
-                        SearchTextBox.Text = SearchTextBox.Text + Chr(codigo_tecla)
+                        ActiveTextBox.Text = ActiveTextBox.Text + Chr(codigo_tecla)
                     End If
                 End If
             End If

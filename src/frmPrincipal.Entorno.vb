@@ -18,14 +18,14 @@ Partial Public Class frmPrincipal
 
         _colorizer.ColorearFormulario(Me)
 
-        _resizer.ObtenerDimensiones(WidthRatio, HeightRatio)
+        _resizer.ObtenerDimensiones(SavedWidth, SavedHeight)
 
-        _resizer.CambiarTamaño(Me, Me.Width, Me.Height, WidthRatio, HeightRatio, True)
+        _resizer.CambiarTamaño(Me, Me.Width, Me.Height, SavedWidth, SavedHeight, True)
 
-        ' From here on these two fields hold the form's width and height, not ratios. ResizeEnd
-        ' reads them back as the size before the drag.
-        Me.WidthRatio = Me.Width
-        Me.HeightRatio = Me.Height
+        ' From here on these two fields hold the form's width and height, not the screen's.
+        ' ResizeEnd reads them back as the size before the drag.
+        Me.SavedWidth = Me.Width
+        Me.SavedHeight = Me.Height
 
         ApplyTranslation()
 
@@ -58,7 +58,7 @@ Partial Public Class frmPrincipal
         Dim strconexion As String = RecursosTextos.Proveedor & Application.StartupPath & RecursosTextos.BD_GEN_INFORMES
 
         ' The connection is only created here, not opened.
-        BackupConnection = New OleDbConnection(strconexion)
+        ReportsConnection = New OleDbConnection(strconexion)
 
 
     End Sub
@@ -158,8 +158,8 @@ Partial Public Class frmPrincipal
     ''' </summary>
     Private Sub SaveFormSize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ResizeBegin
 
-        Me.WidthRatio = Me.Width
-        Me.HeightRatio = Me.Height
+        Me.SavedWidth = Me.Width
+        Me.SavedHeight = Me.Height
     End Sub
 
     Private Sub ResizeForm(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ResizeEnd
@@ -168,12 +168,12 @@ Partial Public Class frmPrincipal
         Dim altoactual As Double = Me.Height
         ' Put the form back at its pre-drag size so that CambiarTamaño gets both the old and the
         ' new size, then store the result for the next resize.
-        Me.Width = Me.WidthRatio
-        Me.Height = Me.HeightRatio
+        Me.Width = Me.SavedWidth
+        Me.Height = Me.SavedHeight
 
-        _resizer.CambiarTamaño(Me, Me.WidthRatio, Me.HeightRatio, anchoactual, altoactual, True)
-        Me.WidthRatio = Me.Width
-        Me.HeightRatio = Me.Height
+        _resizer.CambiarTamaño(Me, Me.SavedWidth, Me.SavedHeight, anchoactual, altoactual, True)
+        Me.SavedWidth = Me.Width
+        Me.SavedHeight = Me.Height
     End Sub
 
     Private Sub HandleNoAction(sender As Object, e As EventArgs) Handles Me.Resize

@@ -6,8 +6,8 @@ Partial Public Class frmPrincipal
     Inherits Form
 
     'Propiedad Panel
-    Private SelectionIndex As Integer = 0
-    Private DraftText As String = ""
+    Private CardFlag As Integer = 0
+    Private EditMode As String = ""
     Private ValidationHelper As New ComprobacionesNet
 
     ' Propiedades del Fichero Personalizacion
@@ -23,17 +23,17 @@ Partial Public Class frmPrincipal
 
 #Region "Inicio Formulario"
     Public Sub New()
-        ' Runs first because the helpers created below take DiscoName and ProcedureName.
-        ObtenerDisco_Procesador(DiscoName, ProcedureName)
+        ' Runs first because the helpers created below take DiscoName and ProcessorName.
+        ObtenerDisco_Procesador(DiscoName, ProcessorName)
         ConnectionHelper = ConexionNet.AbrirConexion
 
         ' Establezco la Conexio a la BD de la Personalizacion
         MainConnection = ConnectionHelper._conexion
 
-        _resizer = New RedimensionarNet(MainConnection, DiscoName, ProcedureName)
+        _resizer = New RedimensionarNet(MainConnection, DiscoName, ProcessorName)
         ' The colour key is the assembly name, a dot, then this form's full type name.
-        _colorizer = New ColorearNet(MainConnection, DiscoName, ProcedureName, System.Reflection.Assembly.GetExecutingAssembly.GetName.Name & "." & Me.GetType.ToString)
-        ConnectionKey = DiscoName & ProcedureName
+        _colorizer = New ColorearNet(MainConnection, DiscoName, ProcessorName, System.Reflection.Assembly.GetExecutingAssembly.GetName.Name & "." & Me.GetType.ToString)
+        PcKey = DiscoName & ProcessorName
 
         AbroConexionInformes()
         DatabaseName = obtenerNombreBD()
@@ -53,7 +53,7 @@ Partial Public Class frmPrincipal
     Private Sub OnFormLoad(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Rebuilt over the connection opened in the constructor.
         ConnectionHelper = New ConexionNet(MainConnection)
-        UtilityHelper = New Utilidades1Net(ConnectionHelper, DiscoName, ProcedureName, DatabaseName, Application.StartupPath)
+        UtilityHelper = New Utilidades1Net(ConnectionHelper, DiscoName, ProcessorName, DatabaseName, Application.StartupPath)
         PantallaInicial()
         PanelTeclado.BackColor = PanelFondo.BackColor
         LineaHorizontal1.ColorLinea = Me.color_barra
@@ -122,16 +122,16 @@ Partial Public Class frmPrincipal
         PanelTactil_FormaPago.ColorLabelAccionPanel = _colorizer.ObtenercolorFondoBoton
         ' Rows come ordered by ID, so each reload selects the lowest ID.
         If LISTPANEL.Count > 0 Then
-            StatusText = CType(LISTPANEL.Item(0), PanelTactil2017.ObjetoPanel).Valor
+            SelectedId = CType(LISTPANEL.Item(0), PanelTactil2017.ObjetoPanel).Valor
         End If
     End Sub
 #End Region
 
 #Region "Pulsar Forma de Pago Control propio"
     Public Sub objPanel_formapago_Click(sender As Object, contenedor As PanelTactil2017.ObjetoPanel) Handles objPanel_formapago.ClickBoton
-        ' TitleText is the name shown in the delete confirmation.
-        StatusText = contenedor.Valor
-        TitleText = contenedor.TextoLabel
+        ' SelectedName is the name shown in the delete confirmation.
+        SelectedId = contenedor.Valor
+        SelectedName = contenedor.TextoLabel
         cargardatosformapagoseleccionado()
     End Sub
 #End Region
@@ -142,12 +142,12 @@ Partial Public Class frmPrincipal
 
         ' With an empty table cargarformaspago sets no selection, so this falls back to ID 1. If
         ' no row matches, every field keeps the cleared values.
-        If StatusText = "" Then
-            StatusText = 1
+        If SelectedId = "" Then
+            SelectedId = 1
         End If
-        ' Val turns StatusText into a number, so text such as "12" gives ID 12 and non-numeric
+        ' Val turns SelectedId into a number, so text such as "12" gives ID 12 and non-numeric
         ' text gives 0.
-        forma = "SELECT * FROM FORMAPAGO WHERE ID = " & Val(StatusText) & ""
+        forma = "SELECT * FROM FORMAPAGO WHERE ID = " & Val(SelectedId) & ""
         Dim datos_formapago As DataTableReader
         datos_formapago = ConnectionHelper.ConsultaBD_DataTableReader(forma)
         While datos_formapago.Read
@@ -156,14 +156,14 @@ Partial Public Class frmPrincipal
             bt_color_formapago.Tag = datos_formapago("COLORF").ToString
             If datos_formapago("COLORF").ToString.Length > 0 Then
                 bt_color_formapago.BackColor = Color.FromArgb(255, Color.FromArgb(CInt(datos_formapago("COLORF"))))
-                FooterText = bt_color_formapago.Tag
+                ColorValue = bt_color_formapago.Tag
             Else
                 bt_color_formapago.BackColor = color_cajatexto
-                FooterText = bt_color_formapago.Tag
+                ColorValue = bt_color_formapago.Tag
             End If
 
             ' If the named file is missing, the picture keeps whatever image was shown before.
-            ' HeaderText still takes the name.
+            ' ImageName still takes the name.
             If Not IsDBNull(datos_formapago("RUTAIMAGEN")) Then
                 If datos_formapago("RUTAIMAGEN").ToString.Length > 0 Then
                     If File.Exists(Application.StartupPath() & "\img\FormaPago\" & datos_formapago("RUTAIMAGEN")) Then
@@ -173,7 +173,7 @@ Partial Public Class frmPrincipal
                         If anterior IsNot Nothing Then anterior.Dispose()
                     End If
                 End If
-                HeaderText = datos_formapago("RUTAIMAGEN")
+                ImageName = datos_formapago("RUTAIMAGEN")
             Else
                 If File.Exists(Application.StartupPath() & "\img\FormaPago\_SinImagen.jpg") Then
                     Dim anterior As Image = pic_foto.Image
@@ -183,8 +183,8 @@ Partial Public Class frmPrincipal
             End If
             ' Only -1 ticks the card box (the Yes/No True of OLE DB databases). Any other value,
             ' including 1, leaves it clear.
-            SelectionIndex = datos_formapago("TARJETA")
-            If SelectionIndex = -1 Then
+            CardFlag = datos_formapago("TARJETA")
+            If CardFlag = -1 Then
                 chek_tarjeta.Checked = True
             Else
                 chek_tarjeta.Checked = False
@@ -278,15 +278,15 @@ Partial Public Class frmPrincipal
             bt_cancelar.Top = cmdeliminar.Top
             bt_cancelar.Left = cmdeliminar.Left
             bt_aceptar.Left = bt_salir.Left
-            ' DraftText records whether the edit buttons were entered to add or to modify.
-            DraftText = "NUEVO"
+            ' EditMode records whether the edit buttons were entered to add or to modify.
+            EditMode = "NUEVO"
             colorcajatexto()
             Dim ret = txt_nombre.Focus()
             txt_nombre.BackColor = color_foco
             chek_tarjeta.ForeColor = Color.Black
         Else
             ' Aviso Limite de Registros
-            Dim objAviso As New Avisos.frmAvisoLimite(MainConnection, DiscoName, ProcedureName, _resizer, TranslationLanguage, "FORMAPAGO")
+            Dim objAviso As New Avisos.frmAvisoLimite(MainConnection, DiscoName, ProcessorName, _resizer, TranslationLanguage, "FORMAPAGO")
             objAviso.ShowDialog()
         End If
     End Sub
@@ -316,7 +316,7 @@ Partial Public Class frmPrincipal
         bt_cancelar.Left = cmdeliminar.Left
         bt_aceptar.Left = bt_salir.Left
         ' Unlike Nuevo, the current values stay in the boxes so they can be changed.
-        DraftText = "MODIFICAR"
+        EditMode = "MODIFICAR"
         colorcajatexto()
 
         Dim ret = txt_nombre.Focus()
@@ -329,21 +329,21 @@ Partial Public Class frmPrincipal
         Dim _TipoLicencia As String = UtilityHelper.ObtenerTipoLic
         ' A demo licence blocks every deletion, even of non-built-in methods.
         If _TipoLicencia = "DEMO" Then
-            Dim AvisoModoDemo As New Avisos.frmModCaducado(MainConnection, DiscoName, ProcedureName, _resizer, TranslationLanguage)
+            Dim AvisoModoDemo As New Avisos.frmModCaducado(MainConnection, DiscoName, ProcessorName, _resizer, TranslationLanguage)
             AvisoModoDemo.ShowDialog()
         Else
             Dim Mensaje As String
             Dim adTable As String = ""
             Dim condicion As String = ""
-            ' IDs 1 to 4 are the built-in payment methods and can never be deleted. StatusText is
+            ' IDs 1 to 4 are the built-in payment methods and can never be deleted. SelectedId is
             ' a string, so it is compared to 4 as a number.
-            If StatusText > 4 Then
+            If SelectedId > 4 Then
                 ValueText = True
                 condicion = condicion & " ID = "
-                Mensaje = MsgBox("¿Desea borrar el posicionamiento " & TitleText & "?", MsgBoxStyle.OkCancel)
+                Mensaje = MsgBox("¿Desea borrar el posicionamiento " & SelectedName & "?", MsgBoxStyle.OkCancel)
                 If Mensaje = MsgBoxResult.Ok Then
                     ' The row is deleted only after OK. Cancel just reloads the screen.
-                    Dim EliminarFormaPago As Integer = ConnectionHelper.Delete_BD_Local("FORMAPAGO", "ID = " & Val(StatusText) & "")
+                    Dim EliminarFormaPago As Integer = ConnectionHelper.Delete_BD_Local("FORMAPAGO", "ID = " & Val(SelectedId) & "")
                 End If
                 PantallaInicial()
             Else
@@ -351,7 +351,7 @@ Partial Public Class frmPrincipal
             End If
             ' The selection resets to ID 1, but PantallaInicial then replaces it with the first
             ' listed ID whenever the table has rows.
-            StatusText = 1
+            SelectedId = 1
             PantallaInicial()
         End If
     End Sub

@@ -7,30 +7,30 @@ Partial Public Class frmPrincipal
     Dim ConnectionHelper As ConexionNet
     Dim UtilityHelper As Utilidades1Net
     Friend WithEvents objPanel_formapago As PanelTactil2017.ObjetoPanel
-    Dim StatusText As String
-    Dim TitleText As String
-    Dim HeaderText As String
-    Dim FooterText As String
+    Dim SelectedId As String
+    Dim SelectedName As String
+    Dim ImageName As String
+    Dim ColorValue As String
     Dim ValueText As String
 
-    Dim SearchTextBox As TextBox
+    Dim ActiveTextBox As TextBox
 
     ''' <summary>
     ''' Holds the connection passed to New. The form does not create it, and every helper built in
     ''' New uses this same object.
     ''' </summary>
     Dim MainConnection As OleDbConnection
-    Dim BackupConnection As OleDbConnection
+    Dim ReportsConnection As OleDbConnection
 
     Dim _resizer As RedimensionarNet
     Dim _colorizer As ColorearNet
     Dim DiscoName As String
-    Dim ProcedureName As String
-    Dim WidthRatio As Double
-    Dim HeightRatio As Double
+    Dim ProcessorName As String
+    Dim SavedWidth As Double
+    Dim SavedHeight As Double
 
     Dim TranslationLanguage As String
-    Dim ConnectionKey As String
+    Dim PcKey As String
     Dim DatabaseName As String
     Dim _translator As IdiomasNet
 
@@ -59,27 +59,27 @@ Partial Public Class frmPrincipal
     ''' </summary>
     Public Sub New(ByVal conexion As OleDbConnection, ByVal disco As String, ByVal proc As String, ByVal idiomaTrad As String)
 
-        SelectionIndex = 0
-        DraftText = ""
+        CardFlag = 0
+        EditMode = ""
         ValidationHelper = New ComprobacionesNet
         MainConnection = conexion
         ConnectionHelper = New ConexionNet(MainConnection)
         DiscoName = disco
-        ProcedureName = proc
+        ProcessorName = proc
         ' The colour key joins the assembly name, a resource string and the namespace-qualified
         ' type name. Two forms with the same class name in different namespaces therefore get
         ' separate keys.
-        _colorizer = New ColorearNet(MainConnection, DiscoName, ProcedureName, Reflection.Assembly.GetExecutingAssembly().GetName().Name & Global.Resources.StringTable.ReadString(3878) & Me.GetType().ToString())
+        _colorizer = New ColorearNet(MainConnection, DiscoName, ProcessorName, Reflection.Assembly.GetExecutingAssembly().GetName().Name & Global.Resources.StringTable.ReadString(3878) & Me.GetType().ToString())
 
-        ' The resizer is built on the same connection, disk name and procedure name as the
+        ' The resizer is built on the same connection, disk name and processor name as the
         ' colourer.
-        _resizer = New RedimensionarNet(MainConnection, DiscoName, ProcedureName)
+        _resizer = New RedimensionarNet(MainConnection, DiscoName, ProcessorName)
 
         TranslationLanguage = idiomaTrad
         ' This is plain concatenation with no separator, so disco "D1" and proc "P2" give "D1P2".
-        ConnectionKey = DiscoName & ProcedureName
+        PcKey = DiscoName & ProcessorName
 
-        ' These two calls come after MainConnection, DiscoName and ProcedureName are assigned, so
+        ' These two calls come after MainConnection, DiscoName and ProcessorName are assigned, so
         ' they see the values passed to New.
         AbroConexionInformes()
         DatabaseName = obtenerNombreBD()
