@@ -26,9 +26,9 @@ Partial Public Class frmPrincipal
         ' The two branches below are chosen by EditMode matching one of two StringTable entries.
         ' If it matches neither, nothing is written, but the reload steps at the end still run.
         If EditMode = StringTable.ReadString(874) Then
-            ' ValidateName returns True when the name box is empty, so the insert runs only when a
-            ' name was typed.
-            If Not ValidateName() Then
+            ' IsNameMissing returns True when the name box is empty, so the insert runs only when
+            ' a name was typed.
+            If Not IsNameMissing() Then
                 'Graba la foto en el directorio destino
                 If Not pic_foto.Tag = "" Then
                     ' Up to On Error GoTo 0, a failing copy does not stop the save. The file name
@@ -99,7 +99,7 @@ Partial Public Class frmPrincipal
             End If
         End If
         ' As in the insert above, nothing is written while the name box is empty.
-        If EditMode = StringTable.ReadString(885) AndAlso Not ValidateName() Then
+        If EditMode = StringTable.ReadString(885) AndAlso Not IsNameMissing() Then
             If Not pic_foto.Tag = "" Then
                 'Graba la foto en el directorio destino
                 On Error Resume Next
@@ -179,25 +179,24 @@ Partial Public Class frmPrincipal
     End Function
 
     ''' <summary>
-    ''' ValidateName: Comprueba si hay nombre en el textbox
+    ''' IsNameMissing: Comprueba si falta el nombre en el textbox
     ''' </summary>
     ''' <returns>Devuelve Falso si hay nombre</returns>
     ''' <remarks></remarks>
-    Private Function ValidateName() As Boolean
-        ' True means the name is missing, which is the reverse of what the name suggests.
-        Dim bl_existe As Boolean
-        bl_existe = False
+    Private Function IsNameMissing() As Boolean
+        Dim bl_falta As Boolean
+        bl_falta = False
         If txt_nombre.Text.Length > 0 Then
-            bl_existe = False
+            bl_falta = False
         Else
             Dim resp As MsgBoxResult
             resp = MsgBox(StringTable.ReadString(1533), MsgBoxStyle.Information, StringTable.ReadString(1630))
             'MENSAJE DE INFORMACION
-            bl_existe = True
+            bl_falta = True
             txt_nombre.Focus()
             txt_nombre.BackColor = color_foco
         End If
-        Return bl_existe
+        Return bl_falta
     End Function
 
     Private Sub OnSelectPhotoClick(sender As Object, e As EventArgs) Handles pic_foto.Click
@@ -231,26 +230,26 @@ Partial Public Class frmPrincipal
     End Function
 
     Private Sub OnPickColorClick(sender As Object, e As EventArgs) Handles bt_color_formapago.Click
-        Dim openFD As New ColorDialog
-        If openFD.ShowDialog() = DialogResult.OK Then
+        Dim dialogo_color As New ColorDialog
+        If dialogo_color.ShowDialog() = DialogResult.OK Then
             ' ToArgb of an opaque colour is negative, so the text always has a sign and a length
             ' above 0.
-            Dim cadena As String = CStr(openFD.Color.ToArgb())
+            Dim cadena As String = CStr(dialogo_color.Color.ToArgb())
             If cadena.Length > 0 Then
                 sender.Tag = cadena
-                sender.BackColor = openFD.Color
+                sender.BackColor = dialogo_color.Color
             End If
             ColorValue = bt_color_formapago.Tag
         End If
     End Sub
 
-    Private Sub OnNoOpClick(sender As Object, e As EventArgs) Handles txt_nombre.Click
+    Private Sub OnNameClick(sender As Object, e As EventArgs) Handles txt_nombre.Click
     End Sub
 
-    Private Sub OnNoOpChange(sender As Object, e As EventArgs) Handles txt_posicionpantalla.Click, txt_posicionpantalla.Enter
+    Private Sub OnPositionClick(sender As Object, e As EventArgs) Handles txt_posicionpantalla.Click, txt_posicionpantalla.Enter
     End Sub
 
-    Private Sub OnPositionKeyPress(sender As Object, e As KeyPressEventArgs) Handles txt_nombre.KeyPress
+    Private Sub OnNameKeyPress(sender As Object, e As KeyPressEventArgs) Handles txt_nombre.KeyPress
         ' Enter (13) or Tab (9) moves input from the name box to the position box.
         If Asc(e.KeyChar) = 13 Or Asc(e.KeyChar) = 9 Then
             txt_posicionpantalla.Focus()
@@ -259,7 +258,7 @@ Partial Public Class frmPrincipal
         End If
     End Sub
 
-    Private Sub OnNoOpLoad(sender As Object, e As EventArgs) Handles txt_nombre.TextChanged
+    Private Sub OnNameTextChanged(sender As Object, e As EventArgs) Handles txt_nombre.TextChanged
 
 
     End Sub
@@ -268,8 +267,8 @@ Partial Public Class frmPrincipal
         If IsLicenseValid() = False Then
             ' The form closes after the notice, and _instance is cleared first so Instance builds
             ' a new form on the next request.
-            Dim mfrmPri10 As New Avisos.frmModCaducado(MainConnection, DiscoName, ProcessorName, _resizer, TranslationLanguage)
-            Dim resp As DialogResult = mfrmPri10.ShowDialog()
+            Dim AvisoCaducado As New Avisos.frmModCaducado(MainConnection, DiscoName, ProcessorName, _resizer, TranslationLanguage)
+            Dim resp As DialogResult = AvisoCaducado.ShowDialog()
             _instance = Nothing
             Me.Close()
         End If

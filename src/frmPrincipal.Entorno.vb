@@ -176,7 +176,7 @@ Partial Public Class frmPrincipal
         Me.SavedHeight = Me.Height
     End Sub
 
-    Private Sub HandleNoAction(sender As Object, e As EventArgs) Handles Me.Resize
+    Private Sub OnFormResize(sender As Object, e As EventArgs) Handles Me.Resize
 
 
     End Sub

@@ -194,8 +194,8 @@ Partial Public Class frmPrincipal
             txt_posicionpantalla.Text = IIf(IsDBNull(datos_formapago("POSICION")), "", datos_formapago("POSICION"))
 
             ' A null Predeterminado counts as 0. Any non-zero value ticks the default box.
-            Dim _IdDB As Integer = IIf(IsDBNull(datos_formapago("Predeterminado")), 0, datos_formapago("Predeterminado"))
-            If _IdDB = 0 Then
+            Dim predeterminado As Integer = IIf(IsDBNull(datos_formapago("Predeterminado")), 0, datos_formapago("Predeterminado"))
+            If predeterminado = 0 Then
                 chkPred.Checked = False
             Else
                 chkPred.Checked = True
