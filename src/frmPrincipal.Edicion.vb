@@ -189,8 +189,7 @@ Partial Public Class frmPrincipal
         If txt_nombre.Text.Length > 0 Then
             bl_falta = False
         Else
-            Dim resp As MsgBoxResult
-            resp = MsgBox(StringTable.ReadString(1533), MsgBoxStyle.Information, StringTable.ReadString(1630))
+            MsgBox(StringTable.ReadString(1533), MsgBoxStyle.Information, StringTable.ReadString(1630))
             'MENSAJE DE INFORMACION
             bl_falta = True
             txt_nombre.Focus()
@@ -222,10 +221,8 @@ Partial Public Class frmPrincipal
     End Sub
 
     Private Function IsFileSizeAllowed(ByVal cadena As String) As Boolean
-        Dim period1 As Long
-        period1 = FileLen(cadena)
         ' The limit is in bytes and inclusive: 75000 passes, 75001 fails.
-        If period1 > 75000 Then Return False
+        If FileLen(cadena) > 75000 Then Return False
         Return True
     End Function
 
@@ -250,8 +247,8 @@ Partial Public Class frmPrincipal
     End Sub
 
     Private Sub OnNameKeyPress(sender As Object, e As KeyPressEventArgs) Handles txt_nombre.KeyPress
-        ' Enter (13) or Tab (9) moves input from the name box to the position box.
-        If Asc(e.KeyChar) = 13 Or Asc(e.KeyChar) = 9 Then
+        ' Enter or Tab moves input from the name box to the position box.
+        If Asc(e.KeyChar) = Keys.Enter Or Asc(e.KeyChar) = Keys.Tab Then
             txt_posicionpantalla.Focus()
             colorcajatexto()
             txt_posicionpantalla.BackColor = color_foco
@@ -268,7 +265,7 @@ Partial Public Class frmPrincipal
             ' The form closes after the notice, and _instance is cleared first so Instance builds
             ' a new form on the next request.
             Dim AvisoCaducado As New Avisos.frmModCaducado(MainConnection, DiscoName, ProcessorName, _resizer, TranslationLanguage)
-            Dim resp As DialogResult = AvisoCaducado.ShowDialog()
+            AvisoCaducado.ShowDialog()
             _instance = Nothing
             Me.Close()
         End If

@@ -92,13 +92,13 @@ Partial Public Class frmPrincipal
                     Catch ex As Exception
                         ' If Open fails, the message is shown and MainConnection keeps the
                         ' database it had.
-                        Dim boton_pulsado As DialogResult = MessageBox.Show(RecursosMensajes.Mensaje + ex.Message)
+                        MessageBox.Show(RecursosMensajes.Mensaje + ex.Message)
                     End Try
 
                 End If
 
             Catch ex As Exception
-                Dim boton_pulsado As DialogResult = MessageBox.Show(RecursosMensajes.Mensaje + ex.Message)
+                MessageBox.Show(RecursosMensajes.Mensaje + ex.Message)
             End Try
 
         Else

@@ -108,7 +108,6 @@ Partial Public Class frmPrincipal
                 ' stored 255 is blue with alpha 0 and is shown as opaque blue.
                 obj.ColorBoton = Color.FromArgb(255, Color.FromArgb(CInt(datos_formapago("COLORF"))))
                 obj.ColorLetraBoton = color_letra
-            Else
             End If
 
             obj.ModoTamañoImagenPictureBox = PictureBoxSizeMode.StretchImage
@@ -147,7 +146,7 @@ Partial Public Class frmPrincipal
         End If
         ' Val turns SelectedId into a number, so text such as "12" gives ID 12 and non-numeric
         ' text gives 0.
-        forma = "SELECT * FROM FORMAPAGO WHERE ID = " & Val(SelectedId) & ""
+        forma = "SELECT * FROM FORMAPAGO WHERE ID = " & Val(SelectedId)
         Dim datos_formapago As DataTableReader
         datos_formapago = ConnectionHelper.ConsultaBD_DataTableReader(forma)
         While datos_formapago.Read
@@ -202,7 +201,7 @@ Partial Public Class frmPrincipal
             End If
         End While
 
-        Dim ret = txt_nombre.Focus()
+        txt_nombre.Focus()
         ' The name box is highlighted to mark the selected method.
         txt_nombre.BackColor = color_resalto
     End Sub
@@ -281,7 +280,7 @@ Partial Public Class frmPrincipal
             ' EditMode records whether the edit buttons were entered to add or to modify.
             EditMode = "NUEVO"
             colorcajatexto()
-            Dim ret = txt_nombre.Focus()
+            txt_nombre.Focus()
             txt_nombre.BackColor = color_foco
             chek_tarjeta.ForeColor = Color.Black
         Else
@@ -319,7 +318,7 @@ Partial Public Class frmPrincipal
         EditMode = "MODIFICAR"
         colorcajatexto()
 
-        Dim ret = txt_nombre.Focus()
+        txt_nombre.Focus()
         chek_tarjeta.ForeColor = Color.Black
     End Sub
 #End Region
@@ -332,22 +331,18 @@ Partial Public Class frmPrincipal
             Dim AvisoModoDemo As New Avisos.frmModCaducado(MainConnection, DiscoName, ProcessorName, _resizer, TranslationLanguage)
             AvisoModoDemo.ShowDialog()
         Else
-            Dim Mensaje As String
-            Dim adTable As String = ""
-            Dim condicion As String = ""
+            Dim respuesta As MsgBoxResult
             ' IDs 1 to 4 are the built-in payment methods and can never be deleted. SelectedId is
             ' a string, so it is compared to 4 as a number.
             If SelectedId > 4 Then
-                ValueText = True
-                condicion = condicion & " ID = "
-                Mensaje = MsgBox("¿Desea borrar el posicionamiento " & SelectedName & "?", MsgBoxStyle.OkCancel)
-                If Mensaje = MsgBoxResult.Ok Then
+                respuesta = MsgBox("¿Desea borrar el posicionamiento " & SelectedName & "?", MsgBoxStyle.OkCancel)
+                If respuesta = MsgBoxResult.Ok Then
                     ' The row is deleted only after OK. Cancel just reloads the screen.
-                    Dim EliminarFormaPago As Integer = ConnectionHelper.Delete_BD_Local("FORMAPAGO", "ID = " & Val(SelectedId) & "")
+                    ConnectionHelper.Delete_BD_Local("FORMAPAGO", "ID = " & Val(SelectedId))
                 End If
                 PantallaInicial()
             Else
-                Dim mensaj = MsgBox("No se pueden borrar las formas en pago del sistema.", MsgBoxStyle.OkOnly)
+                MsgBox("No se pueden borrar las formas en pago del sistema.", MsgBoxStyle.OkOnly)
             End If
             ' The selection resets to ID 1, but PantallaInicial then replaces it with the first
             ' listed ID whenever the table has rows.

@@ -11,7 +11,6 @@ Partial Public Class frmPrincipal
     Dim SelectedName As String
     Dim ImageName As String
     Dim ColorValue As String
-    Dim ValueText As String
 
     Dim ActiveTextBox As TextBox
 
