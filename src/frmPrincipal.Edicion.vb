@@ -4,7 +4,6 @@ Imports System.Data.OleDb
 Imports Resources
 
 Partial Public Class frmPrincipal
-    Inherits System.Windows.Forms.Form
 
     '**** OBJETOS DEL MÓDULO *****'
 

@@ -3,14 +3,6 @@ Imports System.Data.OleDb
 Imports UtilidadesNet
 
 Partial Public Class frmPrincipal
-    Inherits System.Windows.Forms.Form
-
-
-#Region "al entrar almacenamos los colores generales que van a tener los formularios"
-
-#End Region
-
-    'Requerido por el Diseñador de Windows Forms
 
     Public Sub lanzarPrincipal()
 
@@ -113,7 +105,7 @@ Partial Public Class frmPrincipal
         Dim nombreBD As String = ""
 
         ' Keeps the file name up to its first dot, in upper case. For example, "ventas.copia.mdb"
-        ' gives "VENTAS". MainConnection must already be set by SelectDatabaseFile.
+        ' gives "VENTAS". MainConnection must already be set, as both constructors do.
         nombreBD = Split(System.IO.Path.GetFileName(MainConnection.DataSource), ".")(0)
         Return UCase(nombreBD)
 

@@ -1,25 +1,12 @@
 Imports System.Data.OleDb
 Imports UtilidadesNet
 Imports System.IO
-Imports UtilidadesNet.Utilidades1Net
 Partial Public Class frmPrincipal
-    Inherits Form
 
     'Propiedad Panel
     Private CardFlag As Integer = 0
     Private EditMode As String = ""
     Private ValidationHelper As New ComprobacionesNet
-
-    ' Propiedades del Fichero Personalizacion
-
-    ' Colores
-
-    ' Controles
-
-#Region "Instanciamiento Formulario"
-
-#End Region
-
 
 #Region "Inicio Formulario"
     Public Sub New()

@@ -15,8 +15,8 @@ Partial Public Class frmPrincipal
     Dim ActiveTextBox As TextBox
 
     ''' <summary>
-    ''' Holds the connection passed to New. The form does not create it, and every helper built in
-    ''' New uses this same object.
+    ''' Holds the personalisation database's connection: the one passed to New, or the one that
+    ''' ConexionNet opens for the standalone New. Every helper built in New uses this same object.
     ''' </summary>
     Dim MainConnection As OleDbConnection
     Dim ReportsConnection As OleDbConnection
@@ -49,8 +49,6 @@ Partial Public Class frmPrincipal
     Public color_cajatexto As System.Drawing.Color
     Public color_foco As System.Drawing.Color
     Public color_barra As System.Drawing.Color
-
-    'Requerido por el Diseñador de Windows Forms
 
     ''' <summary>
     ''' Stores the caller's connection and settings, builds the helpers that depend on them, then
