@@ -64,10 +64,7 @@ Public Class FormasDePagoTests
 
     <Fact>
     Public Sub Modificar_HabilitaLosCamposYCambiaLosBotones()
-        Dim ventana = Iniciar()
-        Pulsar(Objetos(ventana)(1))
-
-        Pulsar(ventana.cmdmodificar)
+        Dim ventana = ModificandoTarjeta()
 
         Assert.True(ventana.txt_nombre.Enabled AndAlso ventana.txt_posicionpantalla.Enabled AndAlso ventana.bt_color_formapago.Enabled AndAlso ventana.chek_tarjeta.Enabled AndAlso ventana.chkPred.Enabled)
         Assert.Equal("TARJETA", ventana.txt_nombre.Text)
